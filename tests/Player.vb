@@ -1,6 +1,9 @@
 Imports Guess_That_Phrase_
 Imports System.Reflection
 
+' The forms share one X connection under Mono: the tests drive them one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Plays the game as a person would: opens the main form as the program does, types, clicks and
 ''' answers each message box that a click opens.
@@ -22,8 +25,8 @@ Module Player
     End Function
 
     ''' <summary>The 36 letter boxes of the board.</summary>
-    Function Board(ByVal game As frmGuessThatPhrase) As List(Of TextBox)
-        Return game.Controls.OfType(Of TextBox)().Where(Function(box) box.ReadOnly).ToList()
+    Function Board(ByVal game As frmGuessThatPhrase) As IEnumerable(Of TextBox)
+        Return game.Controls.OfType(Of TextBox)().Where(Function(box) box.ReadOnly)
     End Function
 
     Function IsHidden(ByVal box As TextBox) As Boolean

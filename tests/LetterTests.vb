@@ -1,0 +1,51 @@
+Public Class LetterTests
+    <Fact>
+    Public Sub AHitFillsEveryBoxOfThatLetter()
+        Dim game = NewGame()
+
+        Dim messages = Guess("n", game.txtLetter, game.btnLetter)
+
+        Assert.Equal({"There are 4 'N's"}, messages)
+        For Each box In {game.txtN, game.txtN1, game.txtN2, game.txtN3}
+            Assert.Equal("N", box.Text)
+            Assert.Equal(Color.White, box.BackColor)
+        Next
+        Assert.Equal(32, Board(game).Count(AddressOf IsHidden))
+        Assert.Equal("Bell.mp3", game.AxWindowsMediaPlayer1.URL)
+        Assert.False(WrongWindow().Visible)
+    End Sub
+
+    <Fact>
+    Public Sub MissesAddTheMarksInTurnAndTheFourthLoses()
+        Dim game = NewGame()
+        Dim x = WrongWindow()
+        Dim marks = {x.picX, x.picX1, x.picX2}
+
+        ' An empty box, a digit and a letter that is not in the quote are all misses.
+        Dim misses = {"", "7", "z"}
+        For strike = 0 To 2
+            Assert.Equal({"Your Letter is not in This Phrase"}, Guess(misses(strike), game.txtLetter, game.btnLetter))
+            Assert.True(x.Visible)
+            Assert.Equal({True, strike >= 1, strike >= 2}, marks.Select(Function(mark) mark.Visible))
+            Assert.True(WaitForWrongWindowToHide())
+        Next
+
+        Assert.Equal({"Your Letter is not in This Phrase", "You Lose"}, Guess("q", game.txtLetter, game.btnLetter))
+        Assert.True(game.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub FindingEveryLetterWins()
+        Dim game = NewGame()
+        Dim messages As New List(Of String)
+
+        For Each letter In "ADEGHILMNORSTUVWY"
+            messages.AddRange(Guess(letter, game.txtLetter, game.btnLetter))
+        Next
+
+        Assert.Equal(18, messages.Count)
+        Assert.Equal("You Win", messages.Last())
+        Assert.Equal(0, Board(game).Count(AddressOf IsHidden))
+        Assert.True(game.picHelloLady.Visible)
+    End Sub
+End Class
