@@ -370,10 +370,10 @@ Public Class frmGuessThatPhrase
                     Me.Close()
                 ElseIf c = 2 Then
                     c += 1
-                    ' FrmX is not shown again here. It was already shown on the first strike by
-                    ' either handler.
+                    ' FrmX hid itself after the last strike, so it is shown again, as for a letter.
                     FrmX.picX2.Visible = True
                     FrmX.Timer1.Enabled = True
+                    FrmX.Show()
                     txtPhrase.Focus()
                     txtPhrase.SelectAll()
                     mediaplayer.URL = "Thinking.mp3"
@@ -381,6 +381,7 @@ Public Class frmGuessThatPhrase
                     c += 1
                     FrmX.picX1.Visible = True
                     FrmX.Timer1.Enabled = True
+                    FrmX.Show()
                     txtPhrase.Focus()
                     txtPhrase.SelectAll()
                     mediaplayer.URL = "Thinking.mp3"

@@ -18,17 +18,9 @@ Public Class LetterTests
     <Fact>
     Public Sub MissesAddTheMarksInTurnAndTheFourthLoses()
         Dim game = NewGame()
-        Dim x = WrongWindow()
-        Dim marks = {x.picX, x.picX1, x.picX2}
 
         ' An empty box, a digit and a letter that is not in the quote are all misses.
-        Dim misses = {"", "7", "z"}
-        For strike = 0 To 2
-            Assert.Equal({"Your Letter is not in This Phrase"}, Guess(misses(strike), game.txtLetter, game.btnLetter))
-            Assert.True(x.Visible)
-            Assert.Equal({True, strike >= 1, strike >= 2}, marks.Select(Function(mark) mark.Visible))
-            Assert.True(WaitForWrongWindowToHide())
-        Next
+        StrikeThreeTimes({"", "7", "z"}, game.txtLetter, game.btnLetter, "Your Letter is not in This Phrase")
 
         Assert.Equal({"Your Letter is not in This Phrase", "You Lose"}, Guess("q", game.txtLetter, game.btnLetter))
         Assert.True(game.IsDisposed)

@@ -68,4 +68,19 @@ Module Player
         End While
         Return Not WrongWindow().Visible
     End Function
+
+    ''' <summary>
+    ''' Makes three misses and checks that each one shows the Wrong window with one more mark, and
+    ''' that the window hides again after its timer.
+    ''' </summary>
+    Sub StrikeThreeTimes(ByVal misses As String(), ByVal box As TextBox, ByVal button As Button, ByVal message As String)
+        Dim x = WrongWindow()
+        Dim marks = {x.picX, x.picX1, x.picX2}
+        For strike = 0 To 2
+            Assert.Equal({message}, Guess(misses(strike), box, button))
+            Assert.True(x.Visible)
+            Assert.Equal({True, strike >= 1, strike >= 2}, marks.Select(Function(mark) mark.Visible))
+            Assert.True(WaitForWrongWindowToHide())
+        Next
+    End Sub
 End Module
