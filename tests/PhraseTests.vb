@@ -13,6 +13,7 @@ Public Class PhraseTests
     <Fact>
     Public Sub WrongPhrasesShowEachMarkAndTheFourthLoses()
         Dim game = NewGame()
+
         StrikeThreeTimes({"", "hello", "lady"}, game.txtPhrase, game.btnPhrase, "Wrong Answer")
 
         Assert.Equal({"Wrong Answer", "Sorry You Lose"}, Guess("hello lady", game.txtPhrase, game.btnPhrase))
