@@ -35,6 +35,8 @@ Public Class frmGuessThatPhrase
             ' UCase makes the guess case-insensitive. txtLetter has a MaxLength of 1, so the text
             ' is at most one character.
             Letter = UCase(txtLetter.Text)
+            ' A digit, a symbol or an empty box is no guess: the Catch below asks for a letter.
+            If Letter = "" OrElse Not Char.IsLetter(Letter, 0) Then Throw New FormatException(Letter)
             If Letter = "A" Then
                 ' The count in each message must match the number of boxes the branch fills, here
                 ' txtA, txtA1 and txtA2.
@@ -280,10 +282,12 @@ Public Class frmGuessThatPhrase
         mediaplayer.close()
         Try
             Dim Phrase As String
-            ' The match is exact after upper-casing, so spacing and punctuation must match too.
+            ' The match is exact after upper-casing, so spacing must match too.
             ' The target is 43 characters, which fits the txtPhrase MaxLength of 50; a MaxLength
             ' below 43 would make the phrase impossible to type.
             Phrase = UCase(txtPhrase.Text)
+            ' Only letters and spaces make a guess; anything else goes to the Catch below.
+            If Phrase.Trim() = "" OrElse Phrase.Any(Function(ch) Not Char.IsLetter(ch) AndAlso ch <> " "c) Then Throw New FormatException(Phrase)
             If Phrase = "HELLO LADY ELVIS DURAN AND THE MORNING SHOW" Then
                 AxWindowsMediaPlayer1.URL = "winner.wav"
                 MessageBox.Show("Congratulations,You Win", "Guess That Phrase!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -19,8 +19,11 @@ Public Class LetterTests
     Public Sub MissesAddTheMarksInTurnAndTheFourthLoses()
         Dim game = NewGame()
 
-        ' An empty box, a digit and a letter that is not in the quote are all misses.
-        StrikeThreeTimes({"", "7", "z"}, game.txtLetter, game.btnLetter, "Your Letter is not in This Phrase")
+        ' An empty box or a digit is no guess and costs no strike.
+        For Each notALetter In {"", "7"}
+            Assert.Equal({"Please Enter A Letter Only"}, Guess(notALetter, game.txtLetter, game.btnLetter))
+        Next
+        StrikeThreeTimes({"z", "x", "j"}, game.txtLetter, game.btnLetter, "Your Letter is not in This Phrase")
 
         Assert.Equal({"Your Letter is not in This Phrase", "You Lose"}, Guess("q", game.txtLetter, game.btnLetter))
         Assert.True(game.IsDisposed)

@@ -14,7 +14,11 @@ Public Class PhraseTests
     Public Sub WrongPhrasesShowEachMarkAndTheFourthLoses()
         Dim game = NewGame()
 
-        StrikeThreeTimes({"", "hello", "lady"}, game.txtPhrase, game.btnPhrase, "Wrong Answer")
+        ' A blank box or a digit is no guess and costs no strike.
+        For Each notAPhrase In {" ", "hello 2"}
+            Assert.Equal({"Please Enter A Phrase, No Numbers or Symbols"}, Guess(notAPhrase, game.txtPhrase, game.btnPhrase))
+        Next
+        StrikeThreeTimes({"hello", "lady", "elvis"}, game.txtPhrase, game.btnPhrase, "Wrong Answer")
 
         Assert.Equal({"Wrong Answer", "Sorry You Lose"}, Guess("hello lady", game.txtPhrase, game.btnPhrase))
         Assert.True(game.IsDisposed)
