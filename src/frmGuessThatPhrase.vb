@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The game screen. Letter boxes start green, read-only and empty; a correct guess fills every box
-''' for that letter and turns it white. Misses are shown in FrmX and counted in c, and letter and
+''' for that letter and turns it white. Misses are shown in FrmX and counted in strikes, and letter and
 ''' phrase misses share that count.
 ''' </summary>
 Public Class frmGuessThatPhrase
@@ -18,9 +18,9 @@ Public Class frmGuessThatPhrase
     End Sub
     ''' <summary>
     ''' Strike count, from 0 to 3. Misses one to three show picX, picX1 and picX2 in turn; a fourth
-    ''' miss, found with c already 3, ends the game.
+    ''' miss, found with strikes already 3, ends the game.
     ''' </summary>
-    Private c As Integer
+    Private strikes As Integer
     ''' <summary>
     ''' Checks one letter against the hidden quote. Enter triggers this handler, since btnLetter is
     ''' the form's AcceptButton.
@@ -218,21 +218,21 @@ Public Class frmGuessThatPhrase
             Else
                 MessageBox.Show("Your Letter is not in This Phrase", "Guess That Phrase!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 AxWindowsMediaPlayer1.URL = "Buzzer_X.wav"
-                ' Checked before incrementing: with c = 3 the three marks are already shown, so
+                ' Checked before incrementing: with strikes = 3 the three marks are already shown, so
                 ' this miss is the fourth and ends the game.
-                If c = 3 Then
+                If strikes = 3 Then
                     MessageBox.Show("You Lose", "Guess That Phrase!")
                     Close()
-                ElseIf c = 2 Then
-                    c += 1
+                ElseIf strikes = 2 Then
+                    strikes += 1
                     FrmX.picX2.Visible = True
                     FrmX.Timer1.Enabled = True
                     FrmX.Show()
                     txtLetter.Focus()
                     txtLetter.SelectAll()
                     mediaplayer.URL = "Thinking.mp3"
-                ElseIf c = 1 Then
-                    c += 1
+                ElseIf strikes = 1 Then
+                    strikes += 1
                     FrmX.picX1.Visible = True
                     FrmX.Timer1.Enabled = True
                     FrmX.Show()
@@ -240,7 +240,7 @@ Public Class frmGuessThatPhrase
                     txtLetter.SelectAll()
                     mediaplayer.URL = "Thinking.mp3"
                 Else
-                    c += 1
+                    strikes += 1
                     FrmX.picX.Visible = True
                     FrmX.Show()
                     txtLetter.Focus()
@@ -369,11 +369,11 @@ Public Class frmGuessThatPhrase
                 ' Wrong phrases use a different buzzer file from wrong letters.
                 AxWindowsMediaPlayer1.URL = "ubuzzer.mp3"
                 MessageBox.Show("Wrong Answer", "Guess That Phrase!", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                If c = 3 Then
+                If strikes = 3 Then
                     MessageBox.Show("Sorry You Lose", "Guess That Phrase!")
                     Me.Close()
-                ElseIf c = 2 Then
-                    c += 1
+                ElseIf strikes = 2 Then
+                    strikes += 1
                     ' FrmX hid itself after the last strike, so it is shown again, as for a letter.
                     FrmX.picX2.Visible = True
                     FrmX.Timer1.Enabled = True
@@ -381,8 +381,8 @@ Public Class frmGuessThatPhrase
                     txtPhrase.Focus()
                     txtPhrase.SelectAll()
                     mediaplayer.URL = "Thinking.mp3"
-                ElseIf c = 1 Then
-                    c += 1
+                ElseIf strikes = 1 Then
+                    strikes += 1
                     FrmX.picX1.Visible = True
                     FrmX.Timer1.Enabled = True
                     FrmX.Show()
@@ -390,7 +390,7 @@ Public Class frmGuessThatPhrase
                     txtPhrase.SelectAll()
                     mediaplayer.URL = "Thinking.mp3"
                 Else
-                    c += 1
+                    strikes += 1
                     ' The first strike shows FrmX before its first mark is made visible.
                     FrmX.Show()
                     FrmX.picX.Visible = True
