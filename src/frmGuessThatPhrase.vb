@@ -248,17 +248,10 @@ Public Class frmGuessThatPhrase
                     mediaplayer.URL = "Thinking.mp3"
                 End If
             End If
-            Dim GameOver As Integer
             ' Only the first box of each letter is tested, because every branch above fills all of
             ' a letter's boxes together. The test is run after every guess, so guessing an
             ' already-revealed letter can show the win again.
             If txtA.Text = "A" AndAlso txtD.Text = "D" AndAlso txtE.Text = "E" AndAlso txtG.Text = "G" AndAlso txtH.Text = "H" AndAlso txtI.Text = "I" AndAlso txtL.Text = "L" AndAlso txtM.Text = "M" AndAlso txtN.Text = "N" AndAlso txtO.Text = "O" AndAlso txtR.Text = "R" AndAlso txtS.Text = "S" AndAlso txtT.Text = "T" AndAlso txtU.Text = "U" AndAlso txtV.Text = "V" AndAlso txtW.Text = "W" AndAlso txtY.Text = "Y" Then
-                GameOver = 1
-            Else
-                GameOver = 0
-            End If
-            ' GameOver is an Integer; 1 converts to True and 0 to False.
-            If GameOver Then
                 ' The win sound is set before the modal message box so it plays while the box is
                 ' open. In the letter branches, the bell is set after the message box is closed.
                 AxWindowsMediaPlayer1.URL = "winner.wav"
